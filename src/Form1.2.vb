@@ -1,0 +1,140 @@
+Imports System.ComponentModel
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Wait_Time_For_Resource As System.Windows.Forms.TextBox
+    Friend WithEvents Auto_jashn As System.Windows.Forms.CheckBox
+    Friend WithEvents D_sakht As System.Windows.Forms.DataGridView
+    Friend WithEvents Tribe As System.Windows.Forms.TextBox
+
+    ''' <summary>
+    ''' Reports whether settlement newdid_0 already has a queued row, matching column 2 of a grid.
+    ''' Romans check the resource grid for ids below 19 and the building grid otherwise; other
+    ''' tribes always check only the resource grid.
+    ''' </summary>
+    Private Function time_check(ByVal newdid_0 As String, ByVal [id] As String) As Boolean
+        On Error Resume Next
+        Dim v_bo As Boolean = False
+        If Tribe.Text.ToLower = "romans" Then
+            If CInt([id]) < 19 Then
+                ' The loop stops one row short of Rows.Count, so the grid's last row is never
+                ' compared.
+                For b = 0 To Time_Resource.Rows.Count - 2
+                    If Time_Resource.Rows(b).Cells(2).Value.ToString = newdid_0 Then v_bo = True
+                Next
+            Else
+                For b = 0 To Time_Building.Rows.Count - 2
+                    If Time_Building.Rows(b).Cells(2).Value.ToString = newdid_0 Then v_bo = True
+                Next
+            End If
+        End If
+
+        If Tribe.Text.ToLower <> "romans" Then
+            For b = 0 To Time_Resource.Rows.Count - 2
+                If Time_Resource.Rows(b).Cells(2).Value.ToString = newdid_0 Then v_bo = True
+            Next
+        End If
+
+        Return v_bo
+    End Function
+
+    ''' <summary>
+    ''' Both arguments are ByRef, so the caller's index moves back with the removal. For example,
+    ''' removing row 3 sets i to 2, and the caller's Next lands on 3, which now holds the old row 4.
+    ''' </summary>
+    Private Sub Remove_current_task(ByRef d As DataGridView, ByRef i As Integer)
+        On Error Resume Next
+        d.Rows.RemoveAt(i)
+        i = i - 1
+    End Sub
+    Public Sub add_to_time(ByVal newdid_a As String, ByVal id_a As String, ByVal tim As String)
+        On Error Resume Next
+        ' With Auto_jashn ticked, the caller's time is replaced by the wait time from the text
+        ' box.
+        If Auto_jashn.Checked Then tim = Wait_Time_For_Resource.Text
+        Dim list_v() As String
+        If CheckBox10.Checked = True Then Exit Sub
+        Dim bo As Boolean = time_check(newdid_a, id_a)
+        get_c_v()
+        ' A settlement already queued is not added again, so each settlement has at most one row
+        ' per grid.
+        If bo Then Exit Sub
+        ' The column order is name, time, settlement, id; column 2 is the settlement that
+        ' time_check compares against.
+        list_v = New String() {V_Name.Text, tim, newdid_a, id_a}
+        If Tribe.Text.ToLower = "romans" Then 'for roman
+            If CInt(id_a) < 19 Then
+                Time_Resource.Rows.Add(list_v)
+                ' Both grids are re-sorted by column 0 ascending after every Roman insert,
+                ' whichever grid got the row.
+                Time_Resource.Sort(Time_Resource.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+                Time_Building.Sort(Time_Building.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            Else
+                Time_Building.Rows.Add(list_v)
+                Time_Resource.Sort(Time_Resource.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+                Time_Building.Sort(Time_Building.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            End If
+        End If
+
+        ' Non-Roman tribes share one queue, so every id goes to the resource grid.
+        If Tribe.Text.ToLower <> "romans" Then
+            Time_Resource.Rows.Add(list_v)
+            Time_Resource.Sort(Time_Resource.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+        End If
+
+    End Sub
+
+    Private Function remove_full(ByVal wb As WebBrowser, ByVal remove_lnk As String, ByVal n_newdid As String)
+        On Error Resume Next
+        ' The grid stays hidden while rows are removed and is shown again once both passes finish.
+        D_sakht.Visible = False
+        Dim lnk_nwdid As String
+        Dim num_ As Object
+        Dim rowc As Integer
+        Dim z As Integer = 1
+        Dim [t], j, s As Integer
+        Dim newdidt As String
+
+        ' RemoveAt shifts later rows up, so the row after a match is skipped in that pass.
+        ' Repeating the scan 20 times catches matches that follow one another.
+        Do
+            rowc = D_sakht.Rows.Count
+            For [t] = 0 To rowc
+                lnk_nwdid = D_sakht.Rows(t).Cells(0).Value.ToString
+                ' A doubled settlement suffix is collapsed before comparing. With n_newdid "k",
+                ' the text "k&k" becomes "k".
+                lnk_nwdid = Replace(lnk_nwdid, n_newdid & "&" & n_newdid, n_newdid)
+                If lnk_nwdid = remove_lnk Then
+                    D_sakht.Rows.RemoveAt(t)
+                End If
+
+                If lnk_nwdid = remove_lnk & n_newdid Then
+                    D_sakht.Rows.RemoveAt(t)
+                End If
+            Next
+
+            z = z + 1
+        Loop Until z > 20
+
+
+        ' DoEvents lets the form handle pending messages between passes.
+        For j = 1 To 20
+            Application.DoEvents()
+            For s = 0 To D_sakht.Rows.Count - 1
+                lnk_nwdid = D_sakht.Rows(s).Cells(0).Value.ToString
+                lnk_nwdid = Replace(lnk_nwdid, n_newdid & "&" & n_newdid, n_newdid)
+                newdidt = remove_lnk.ToString & "newdid=" & newdid.Text
+                If lnk_nwdid = newdidt Then
+                    ' Links ending in "newdid=" plus the label's settlement are removed only when
+                    ' Auto_jashn is unticked.
+                    If Not Auto_jashn.Checked Then D_sakht.Rows.RemoveAt(s)
+                End If
+            Next
+        Next
+
+        D_sakht.Visible = True
+        Return num_
+    End Function
+
+
+End Class
