@@ -7,6 +7,9 @@ Partial Public Class Form1
     Friend WithEvents D_sakht As System.Windows.Forms.DataGridView
     Friend WithEvents Tribe As System.Windows.Forms.TextBox
 
+    ' The top row of the hidden panels, where Runing_ and end_counter stand; T_Run and Logs use it.
+    Private Const maxCH As Integer = 9
+
     ''' <summary>
     ''' Reports whether settlement newdid_0 already has a queued row, matching column 2 of a grid.
     ''' Romans check the resource grid for ids below 19 and the building grid otherwise; other
@@ -82,6 +85,24 @@ Partial Public Class Form1
             Time_Resource.Sort(Time_Resource.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Reads the current village from the page in WebBrowser1: the village list's active link
+    ''' whose href carries newdid=. Its text goes to V_Name and the number after newdid= to newdid.
+    ''' With no page, or no such link, both stay as they are.
+    ''' </summary>
+    Private Sub get_c_v()
+        On Error Resume Next
+        If WebBrowser1.Document Is Nothing Then Exit Sub
+        For Each lnk As HtmlElement In WebBrowser1.Document.GetElementsByTagName("a")
+            Dim href As String = lnk.GetAttribute("href")
+            If lnk.GetAttribute("className").Contains("active") And href.Contains("newdid=") Then
+                V_Name.Text = lnk.InnerText
+                newdid.Text = Split(Split(href, "newdid=")(1), "&")(0)
+                Exit Sub
+            End If
+        Next
     End Sub
 
     Private Function remove_full(ByVal wb As WebBrowser, ByVal remove_lnk As String, ByVal n_newdid As String)

@@ -1,6 +1,12 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Private Sub InitializeComponentPart2()
+    End Sub
+    Private Sub InitializeComponentPart3()
+    End Sub
+    Private Sub InitializeComponentPart4()
+    End Sub
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart5()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
@@ -1240,5 +1246,7 @@ Partial Public Class Form1
         Me.GroupBox28.Controls.Add(Me.TextBox40)
         Me.GroupBox28.Controls.Add(Me.TextBox12)
         Me.GroupBox28.Controls.Add(Me.TextBox39)
+    End Sub
+    Private Sub InitializeComponentPart6()
     End Sub
 End Class
