@@ -92,7 +92,7 @@ Partial Public Class Form1
     ''' whose href carries newdid=. Its text goes to V_Name and the number after newdid= to newdid.
     ''' With no page, or no such link, both stay as they are.
     ''' </summary>
-    Private Sub get_c_v()
+    Private Sub get_c_v() Handles Button51.Click
         On Error Resume Next
         If WebBrowser1.Document Is Nothing Then Exit Sub
         For Each lnk As HtmlElement In WebBrowser1.Document.GetElementsByTagName("a")
@@ -103,6 +103,55 @@ Partial Public Class Form1
                 Exit Sub
             End If
         Next
+    End Sub
+
+    Private Sub Button161_Click(sender As Object, e As EventArgs) Handles Button161.Click
+        Logs.Visible = Not Logs.Visible
+    End Sub
+
+    Private Sub Button160_Click(sender As Object, e As EventArgs) Handles Button160.Click
+        alarm_pic.Visible = False
+        My.Computer.Audio.Stop()
+    End Sub
+
+    ' The help file ships beside Valnozo.exe.
+    Private Sub Button99_Click(sender As Object, e As EventArgs) Handles Button99.Click
+        RichTextBox3.Text = IO.File.ReadAllText(IO.Path.Combine(My.Application.Info.DirectoryPath, "Help.txt"))
+    End Sub
+
+    ''' <summary>
+    ''' Stage-2 plans of GroupBox23: the maximum levels up_1 to up_8 of the main building,
+    ''' warehouse, granary, rally point, barracks, academy, smithy and stable.
+    ''' </summary>
+    Private Sub Button95_Click(sender As Object, e As EventArgs) Handles Button95.Click, Button96.Click, Button97.Click
+        Dim plan() As String = Split("20 10 10 1 10 5 3 10")
+        If sender Is Button96 Then plan = Split("10 10 10 1 0 0 0 0")
+        If sender Is Button97 Then plan = Split("20 20 20 20 20 20 20 20")
+        Dim ups() As TextBox = {up_1, up_2, up_3, up_4, up_5, up_6, up_7, up_8}
+        For i = 0 To 7
+            ups(i).Text = plan(i)
+        Next
+    End Sub
+
+    Private Sub Button98_Click(sender As Object, e As EventArgs) Handles Button98.Click
+        up_2.Text = "20"
+        up_3.Text = "20"
+    End Sub
+
+    Private Sub Button112_Click(sender As Object, e As EventArgs) Handles Button112.Click
+        Tozih_1.Visible = Not Tozih_1.Visible
+    End Sub
+
+    Private Sub Button93_Click(sender As Object, e As EventArgs) Handles Button93.Click
+        tozih_aval_app.Visible = Not tozih_aval_app.Visible
+    End Sub
+
+    Private Sub ANti_Bot_show_Click(sender As Object, e As EventArgs) Handles ANti_Bot_show.Click
+        hiden_group.Visible = Not hiden_group.Visible
+    End Sub
+
+    Private Sub Button100_Click(sender As Object, e As EventArgs) Handles Button100.Click
+        ragbari.Text = ""
     End Sub
 
     Private Function remove_full(ByVal wb As WebBrowser, ByVal remove_lnk As String, ByVal n_newdid As String)
