@@ -154,6 +154,63 @@ Partial Public Class Form1
         ragbari.Text = ""
     End Sub
 
+    Private Sub Label163_Click(sender As Object, e As EventArgs) Handles Label163.Click
+        TabControl1.SelectedTab = TabPage23
+    End Sub
+
+    Private Sub Label162_Click(sender As Object, e As EventArgs) Handles Label162.Click
+        alert_sakht.Visible = False
+    End Sub
+
+    Private Sub Label60_Click(sender As Object, e As EventArgs) Handles Label60.Click
+        version1.Text = My.Application.Info.Version.ToString
+    End Sub
+
+    ' A click on a field's caption puts the focus in that field.
+    Private Sub Label151_Click(sender As Object, e As EventArgs) Handles Label151.Click, Label137.Click, c_hour.Click, Label136.Click, c_min.Click, c_sec.Click, Label75.Click
+        dont_save_3_stop_time.Focus()
+    End Sub
+
+    Private Sub Label6_Click(sender As Object, e As EventArgs) Handles Label6.Click
+        V_ID.Focus()
+    End Sub
+
+    Private Sub Label64_Click(sender As Object, e As EventArgs) Handles Label64.Click, Label65.Click
+        V_Name.Focus()
+    End Sub
+
+    Private Sub Label66_Click(sender As Object, e As EventArgs) Handles Label66.Click, Label28.Click
+        gh_cnt.Focus()
+    End Sub
+
+    Private Sub Label98_Click(sender As Object, e As EventArgs) Handles Label98.Click
+        TextBox24.Focus()
+    End Sub
+
+    Private Sub Label158_Click(sender As Object, e As EventArgs) Handles Label158.Click
+        TextBox6.Focus()
+    End Sub
+
+    Private Sub Label97_Click(sender As Object, e As EventArgs) Handles Label97.Click
+        advan_az.Focus()
+    End Sub
+
+    Private Sub Label96_Click(sender As Object, e As EventArgs) Handles Label96.Click
+        advan_ta.Focus()
+    End Sub
+
+    Private Sub Wait_for_run_complate_Click(sender As Object, e As EventArgs) Handles Wait_for_run_complate.Click
+        max_wait.Focus()
+    End Sub
+
+    Private Sub bikar_Click(sender As Object, e As EventArgs) Handles bikar.Click
+        bikar_ta.Focus()
+    End Sub
+
+    Private Sub esterahat_cnt_Click(sender As Object, e As EventArgs) Handles esterahat_cnt.Click
+        esterahat_max.Focus()
+    End Sub
+
     Private Function remove_full(ByVal wb As WebBrowser, ByVal remove_lnk As String, ByVal n_newdid As String)
         On Error Resume Next
         ' The grid stays hidden while rows are removed and is shown again once both passes finish.

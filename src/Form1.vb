@@ -1402,7 +1402,6 @@ Partial Public Class Form1
         '
         'GroupBox29
         '
-        Me.GroupBox29.Controls.Add(Me.dont_save_4_stop_check)
         Me.GroupBox29.Controls.Add(Me.Label151)
         Me.GroupBox29.Controls.Add(Me.dont_save_3_stop_time)
         Me.GroupBox29.Controls.Add(Me.Label137)
@@ -1411,6 +1410,7 @@ Partial Public Class Form1
         Me.GroupBox29.Controls.Add(Me.c_min)
         Me.GroupBox29.Controls.Add(Me.c_sec)
         Me.GroupBox29.Controls.Add(Me.Label75)
+        Me.GroupBox29.Controls.Add(Me.dont_save_4_stop_check)
         Me.GroupBox29.Controls.Add(Me.c_day)
         Me.GroupBox29.Controls.Add(Me.Label153)
         Me.GroupBox29.Controls.Add(Me.Label154)
@@ -1419,74 +1419,74 @@ Partial Public Class Form1
         Me.GroupBox29.Controls.Add(Me.Label138)
         Me.GroupBox29.Location = New System.Drawing.Point(3, 80)
         Me.GroupBox29.Name = "GroupBox29"
-        Me.GroupBox29.Size = New System.Drawing.Size(511, 97)
+        Me.GroupBox29.Size = New System.Drawing.Size(506, 97)
         Me.GroupBox29.Text = "زمان توقف"
         '
         'dont_save_4_stop_check
         '
-        Me.dont_save_4_stop_check.Location = New System.Drawing.Point(6, 19)
+        Me.dont_save_4_stop_check.Location = New System.Drawing.Point(6, 45)
         Me.dont_save_4_stop_check.Name = "dont_save_4_stop_check"
         Me.dont_save_4_stop_check.Size = New System.Drawing.Size(162, 20)
         Me.dont_save_4_stop_check.Text = "توقف در زمان تعیین شده"
         '
         'dont_save_3_stop_time
         '
-        Me.dont_save_3_stop_time.Location = New System.Drawing.Point(243, 19)
+        Me.dont_save_3_stop_time.Location = New System.Drawing.Point(75, 19)
         Me.dont_save_3_stop_time.Name = "dont_save_3_stop_time"
         Me.dont_save_3_stop_time.Size = New System.Drawing.Size(80, 20)
         '
         'Label151
         '
-        Me.Label151.Location = New System.Drawing.Point(174, 19)
+        Me.Label151.Location = New System.Drawing.Point(6, 19)
         Me.Label151.Name = "Label151"
         Me.Label151.Size = New System.Drawing.Size(63, 20)
         Me.Label151.Text = "زمان توقف"
         '
         'Label137
         '
-        Me.Label137.Location = New System.Drawing.Point(329, 19)
+        Me.Label137.Location = New System.Drawing.Point(161, 19)
         Me.Label137.Name = "Label137"
         Me.Label137.Size = New System.Drawing.Size(63, 20)
         Me.Label137.Text = "ساعت توقف"
         '
         'c_day
         '
-        Me.c_day.Location = New System.Drawing.Point(169, 45)
+        Me.c_day.Location = New System.Drawing.Point(174, 45)
         Me.c_day.Name = "c_day"
         Me.c_day.Size = New System.Drawing.Size(26, 20)
         Me.c_day.Text = "روز"
         '
         'Label153
         '
-        Me.Label153.Location = New System.Drawing.Point(201, 45)
+        Me.Label153.Location = New System.Drawing.Point(206, 45)
         Me.Label153.Name = "Label153"
         Me.Label153.Size = New System.Drawing.Size(64, 20)
         Me.Label153.Text = "Label153"
         '
         'Label154
         '
-        Me.Label154.Location = New System.Drawing.Point(271, 45)
+        Me.Label154.Location = New System.Drawing.Point(276, 45)
         Me.Label154.Name = "Label154"
         Me.Label154.Size = New System.Drawing.Size(64, 20)
         Me.Label154.Text = "Label154"
         '
         'Label152
         '
-        Me.Label152.Location = New System.Drawing.Point(341, 45)
+        Me.Label152.Location = New System.Drawing.Point(346, 45)
         Me.Label152.Name = "Label152"
         Me.Label152.Size = New System.Drawing.Size(64, 20)
         Me.Label152.Text = "Label152"
         '
         'Label140
         '
-        Me.Label140.Location = New System.Drawing.Point(411, 45)
+        Me.Label140.Location = New System.Drawing.Point(416, 45)
         Me.Label140.Name = "Label140"
         Me.Label140.Size = New System.Drawing.Size(64, 20)
         Me.Label140.Text = "Label140"
         '
         'c_hour
         '
-        Me.c_hour.Location = New System.Drawing.Point(398, 19)
+        Me.c_hour.Location = New System.Drawing.Point(230, 19)
         Me.c_hour.Name = "c_hour"
         Me.c_hour.Size = New System.Drawing.Size(32, 20)
         Me.c_hour.Text = "ساعت"
@@ -1500,62 +1500,62 @@ Partial Public Class Form1
         '
         'c_min
         '
-        Me.c_min.Location = New System.Drawing.Point(6, 45)
+        Me.c_min.Location = New System.Drawing.Point(343, 19)
         Me.c_min.Name = "c_min"
         Me.c_min.Size = New System.Drawing.Size(38, 20)
         Me.c_min.Text = "دقیقه"
         '
         'Label136
         '
-        Me.Label136.Location = New System.Drawing.Point(436, 19)
+        Me.Label136.Location = New System.Drawing.Point(268, 19)
         Me.Label136.Name = "Label136"
         Me.Label136.Size = New System.Drawing.Size(69, 20)
         Me.Label136.Text = "دقیقه توقف"
         '
         'c_sec
         '
-        Me.c_sec.Location = New System.Drawing.Point(50, 45)
+        Me.c_sec.Location = New System.Drawing.Point(387, 19)
         Me.c_sec.Name = "c_sec"
         Me.c_sec.Size = New System.Drawing.Size(38, 20)
         Me.c_sec.Text = "ثانیه"
         '
         'Label75
         '
-        Me.Label75.Location = New System.Drawing.Point(94, 45)
+        Me.Label75.Location = New System.Drawing.Point(431, 19)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(69, 20)
         Me.Label75.Text = "ثانیه توقف"
         '
         'katakata
         '
-        Me.katakata.Location = New System.Drawing.Point(520, 80)
+        Me.katakata.Location = New System.Drawing.Point(515, 80)
         Me.katakata.Name = "katakata"
         Me.katakata.Size = New System.Drawing.Size(64, 20)
         Me.katakata.Text = "katakata"
         '
         'TextBox41
         '
-        Me.TextBox41.Location = New System.Drawing.Point(590, 80)
+        Me.TextBox41.Location = New System.Drawing.Point(585, 80)
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.Size = New System.Drawing.Size(80, 20)
         '
         'Button35
         '
-        Me.Button35.Location = New System.Drawing.Point(676, 80)
+        Me.Button35.Location = New System.Drawing.Point(671, 80)
         Me.Button35.Name = "Button35"
         Me.Button35.Size = New System.Drawing.Size(90, 25)
         Me.Button35.Text = "Button35"
         '
         'Button32
         '
-        Me.Button32.Location = New System.Drawing.Point(772, 80)
+        Me.Button32.Location = New System.Drawing.Point(767, 80)
         Me.Button32.Name = "Button32"
         Me.Button32.Size = New System.Drawing.Size(90, 25)
         Me.Button32.Text = "Button32"
         '
         'Button34
         '
-        Me.Button34.Location = New System.Drawing.Point(868, 80)
+        Me.Button34.Location = New System.Drawing.Point(863, 80)
         Me.Button34.Name = "Button34"
         Me.Button34.Size = New System.Drawing.Size(90, 25)
         Me.Button34.Text = "Button34"

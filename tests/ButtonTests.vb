@@ -1,14 +1,4 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
-' The buttons are clicked as a user clicks them: on the shown form, their tab selected.
 Public Class ButtonTests
-
-    Private Shared Function ShownOn(page As Func(Of Form1, TabPage)) As Form1
-        Dim f As New Form1()
-        f.Show()
-        f.TabControl1.SelectedTab = page(f)
-        Return f
-    End Function
 
     <Fact>
     Public Sub Button161_shows_and_hides_Logs()
