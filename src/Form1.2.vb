@@ -96,10 +96,10 @@ Partial Public Class Form1
         On Error Resume Next
         If WebBrowser1.Document Is Nothing Then Exit Sub
         For Each lnk As HtmlElement In WebBrowser1.Document.GetElementsByTagName("a")
-            Dim href As String = lnk.GetAttribute("href")
-            If lnk.GetAttribute("className").Contains("active") And href.Contains("newdid=") Then
+            Dim m = System.Text.RegularExpressions.Regex.Match(lnk.GetAttribute("href"), "newdid=(\d+)")
+            If lnk.GetAttribute("className").Contains("active") And m.Success Then
                 V_Name.Text = lnk.InnerText
-                newdid.Text = Split(Split(href, "newdid=")(1), "&")(0)
+                newdid.Text = m.Groups(1).Value
                 Exit Sub
             End If
         Next
