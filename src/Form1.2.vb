@@ -117,6 +117,7 @@ Partial Public Class Form1
     ' The help file ships beside Valnozo.exe.
     Private Sub Button99_Click(sender As Object, e As EventArgs) Handles Button99.Click
         RichTextBox3.Text = IO.File.ReadAllText(IO.Path.Combine(My.Application.Info.DirectoryPath, "Help.txt"))
+        dont_save1.Visible = False
     End Sub
 
     ''' <summary>

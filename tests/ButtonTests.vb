@@ -24,6 +24,7 @@ Public Class ButtonTests
         Using f = ShownOn(Function(x) x.TabPage23)
             f.Button99.PerformClick()
             Assert.StartsWith("راهنمای برنامه", f.RichTextBox3.Text)
+            Assert.Same(f.RichTextBox3, f.TabPage23.GetChildAtPoint(New Drawing.Point(5, 5), GetChildAtPointSkip.Invisible))
         End Using
     End Sub
 
