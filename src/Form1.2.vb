@@ -223,12 +223,12 @@ Partial Public Class Form1
         Dim [t], j, s As Integer
         Dim newdidt As String
 
-        ' RemoveAt shifts later rows up, so the row after a match is skipped in that pass.
-        ' Repeating the scan 20 times catches matches that follow one another.
+        ' Rows are scanned from the last one, so RemoveAt shifts only rows already scanned.
+        ' The scan is repeated 20 times.
         Do
             rowc = D_sakht.Rows.Count
-            For [t] = 0 To rowc
-                lnk_nwdid = D_sakht.Rows(t).Cells(0).Value.ToString
+            For [t] = rowc - 1 To 0 Step -1
+                lnk_nwdid = Convert.ToString(D_sakht.Rows(t).Cells(0).Value)
                 ' A doubled settlement suffix is collapsed before comparing. With n_newdid "k",
                 ' the text "k&k" becomes "k".
                 lnk_nwdid = Replace(lnk_nwdid, n_newdid & "&" & n_newdid, n_newdid)
@@ -248,8 +248,8 @@ Partial Public Class Form1
         ' DoEvents lets the form handle pending messages between passes.
         For j = 1 To 20
             Application.DoEvents()
-            For s = 0 To D_sakht.Rows.Count - 1
-                lnk_nwdid = D_sakht.Rows(s).Cells(0).Value.ToString
+            For s = D_sakht.Rows.Count - 1 To 0 Step -1
+                lnk_nwdid = Convert.ToString(D_sakht.Rows(s).Cells(0).Value)
                 lnk_nwdid = Replace(lnk_nwdid, n_newdid & "&" & n_newdid, n_newdid)
                 newdidt = remove_lnk.ToString & "newdid=" & newdid.Text
                 If lnk_nwdid = newdidt Then
