@@ -15,30 +15,30 @@ Partial Public Class Form1
     ''' Romans check the resource grid for ids below 19 and the building grid otherwise; other
     ''' tribes always check only the resource grid.
     ''' </summary>
-    Private Function time_check(ByVal newdid_0 As String, ByVal [id] As String) As Boolean
+    Private Function time_check(ByVal newdid_0 As String, ByVal id As String) As Boolean
         On Error Resume Next
-        Dim v_bo As Boolean = False
+        Dim found As Boolean = False
         If Tribe.Text.ToLower = "romans" Then
-            If CInt([id]) < 19 Then
+            If CInt(id) < 19 Then
                 ' The loop stops one row short of Rows.Count, so the grid's last row is never
                 ' compared.
                 For b = 0 To Time_Resource.Rows.Count - 2
-                    If Time_Resource.Rows(b).Cells(2).Value.ToString = newdid_0 Then v_bo = True
+                    If Time_Resource.Rows(b).Cells(2).Value.ToString = newdid_0 Then found = True
                 Next
             Else
                 For b = 0 To Time_Building.Rows.Count - 2
-                    If Time_Building.Rows(b).Cells(2).Value.ToString = newdid_0 Then v_bo = True
+                    If Time_Building.Rows(b).Cells(2).Value.ToString = newdid_0 Then found = True
                 Next
             End If
         End If
 
         If Tribe.Text.ToLower <> "romans" Then
             For b = 0 To Time_Resource.Rows.Count - 2
-                If Time_Resource.Rows(b).Cells(2).Value.ToString = newdid_0 Then v_bo = True
+                If Time_Resource.Rows(b).Cells(2).Value.ToString = newdid_0 Then found = True
             Next
         End If
 
-        Return v_bo
+        Return found
     End Function
 
     ''' <summary>
@@ -56,12 +56,12 @@ Partial Public Class Form1
         ' box.
         If Auto_jashn.Checked Then tim = Wait_Time_For_Resource.Text
         Dim list_v() As String
-        If CheckBox10.Checked = True Then Exit Sub
-        Dim bo As Boolean = time_check(newdid_a, id_a)
+        If CheckBox10.Checked Then Exit Sub
+        Dim queued As Boolean = time_check(newdid_a, id_a)
         get_c_v()
         ' A settlement already queued is not added again, so each settlement has at most one row
         ' per grid.
-        If bo Then Exit Sub
+        If queued Then Exit Sub
         ' The column order is name, time, settlement, id; column 2 is the settlement that
         ' time_check compares against.
         list_v = New String() {V_Name.Text, tim, newdid_a, id_a}
@@ -70,19 +70,19 @@ Partial Public Class Form1
                 Time_Resource.Rows.Add(list_v)
                 ' Both grids are re-sorted by column 0 ascending after every Roman insert,
                 ' whichever grid got the row.
-                Time_Resource.Sort(Time_Resource.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
-                Time_Building.Sort(Time_Building.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+                Time_Resource.Sort(Time_Resource.Columns(0), ListSortDirection.Ascending)
+                Time_Building.Sort(Time_Building.Columns(0), ListSortDirection.Ascending)
             Else
                 Time_Building.Rows.Add(list_v)
-                Time_Resource.Sort(Time_Resource.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
-                Time_Building.Sort(Time_Building.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+                Time_Resource.Sort(Time_Resource.Columns(0), ListSortDirection.Ascending)
+                Time_Building.Sort(Time_Building.Columns(0), ListSortDirection.Ascending)
             End If
         End If
 
         ' Non-Roman tribes share one queue, so every id goes to the resource grid.
         If Tribe.Text.ToLower <> "romans" Then
             Time_Resource.Rows.Add(list_v)
-            Time_Resource.Sort(Time_Resource.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            Time_Resource.Sort(Time_Resource.Columns(0), ListSortDirection.Ascending)
         End If
 
     End Sub
@@ -217,17 +217,16 @@ Partial Public Class Form1
         ' The grid stays hidden while rows are removed and is shown again once both passes finish.
         D_sakht.Visible = False
         Dim lnk_nwdid As String
-        Dim num_ As Object
         Dim rowc As Integer
         Dim z As Integer = 1
-        Dim [t], j, s As Integer
+        Dim t, j, s As Integer
         Dim newdidt As String
 
         ' Rows are scanned from the last one, so RemoveAt shifts only rows already scanned.
         ' The scan is repeated 20 times.
         Do
             rowc = D_sakht.Rows.Count
-            For [t] = rowc - 1 To 0 Step -1
+            For t = rowc - 1 To 0 Step -1
                 lnk_nwdid = Convert.ToString(D_sakht.Rows(t).Cells(0).Value)
                 ' A doubled settlement suffix is collapsed before comparing. With n_newdid "k",
                 ' the text "k&k" becomes "k".
@@ -251,7 +250,7 @@ Partial Public Class Form1
             For s = D_sakht.Rows.Count - 1 To 0 Step -1
                 lnk_nwdid = Convert.ToString(D_sakht.Rows(s).Cells(0).Value)
                 lnk_nwdid = Replace(lnk_nwdid, n_newdid & "&" & n_newdid, n_newdid)
-                newdidt = remove_lnk.ToString & "newdid=" & newdid.Text
+                newdidt = remove_lnk & "newdid=" & newdid.Text
                 If lnk_nwdid = newdidt Then
                     ' Links ending in "newdid=" plus the label's settlement are removed only when
                     ' Auto_jashn is unticked.
@@ -261,7 +260,7 @@ Partial Public Class Form1
         Next
 
         D_sakht.Visible = True
-        Return num_
+        Return Nothing
     End Function
 
 
